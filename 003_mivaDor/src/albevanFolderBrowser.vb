@@ -1,0 +1,64 @@
+Public Class albevanFolderBrowser
+#Region "DECLARATION"
+    Private Shared albevanFolderBrowser_IC_AllobjectList As New System.Collections.Generic.List(Of WeakReference) ' liste de type weakreference definie dans l'espace de nom systeme.collection.generic
+    Const This_ClassName As String = "AlbevanFolderBrowser"
+    Dim currentSeletedPath As String
+    Dim m_isRightToLeft As Boolean
+#End Region
+
+#Region "CUSTOM EVENTS"
+    Public Event selectionTerminated(ByVal sender As Object)
+    Public Event not_Accepted_Folder(ByVal sender As Object)
+#End Region
+
+#Region "PROPERTIES GET AND SET HANDLING"
+    ''' <summary>
+    ''' return the seleced folder path
+    ''' </summary>
+    ''' <returns>string</returns>
+    Property selectedFolder() As String
+        Get
+            Return currentSeletedPath
+        End Get
+        Set(ByVal value As String)
+            ' Only stores the path. No event is raised and no child control is updated.
+            currentSeletedPath = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Only a flag is kept here. No child control's RightToLeft is changed by this setter.
+    ''' </summary>
+    Property isRightToLeft() As Boolean
+        Get
+            Return m_isRightToLeft
+        End Get
+        Set(ByVal value As Boolean)
+            m_isRightToLeft = value
+        End Set
+    End Property
+
+    Property file_To_check_In_selected_Folder As String
+
+
+    Property isTextBackupTextReadOnly As Boolean
+
+    Property FileName As String
+
+    Property Description As String
+
+    ''' <summary>
+    ''' The border is drawn by panelMain, not by the UserControl. The base BorderStyle keeps its own
+    ''' value.
+    ''' </summary>
+    Public Overloads Property BorderStyle As BorderStyle
+        Set(value As BorderStyle)
+            Me.panelMain.BorderStyle = value
+        End Set
+        Get
+            Return Me.panelMain.BorderStyle
+        End Get
+    End Property
+#End Region
+
+End Class
