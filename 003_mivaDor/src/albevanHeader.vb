@@ -167,5 +167,56 @@ Public Class albevanHeader
         End Set
     End Property
 
+#Region "Handlers"
+
+    Private Sub lblClose1_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles lblClose1.LinkClicked
+        parentDialog.Close()
+        RaiseEvent closed()
+    End Sub
+
+    Private Sub lblMinimize_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles lblMinimize.LinkClicked
+        parentDialog.WindowState = FormWindowState.Minimized
+        RaiseEvent reduced()
+    End Sub
+
+    Private Sub lblMaximize2_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles lblMaximize2.LinkClicked
+        parentDialog.WindowState = If(parentDialog.WindowState = FormWindowState.Maximized, FormWindowState.Normal, FormWindowState.Maximized)
+    End Sub
+
+    ''' <summary>
+    ''' Keeps where the pointer was pressed, in screen coordinates, from the dialog's corner.
+    ''' </summary>
+    Private Sub header_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles panelTop.MouseDown, lblTitle.MouseDown
+        Dim p As Point = CType(sender, Control).PointToScreen(e.Location)
+        m_isMouseDown = True
+        currentMouseX = p.X - parentDialog.Left
+        currentMouseY = p.Y - parentDialog.Top
+    End Sub
+
+    Private Sub header_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles panelTop.MouseUp, lblTitle.MouseUp
+        m_isMouseDown = False
+    End Sub
+
+    ''' <summary>
+    ''' Drags parentDialog while the pointer is down on the header, also where it runs over the dialog.
+    ''' </summary>
+    Private Sub form_mouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles panelTop.MouseMove, lblTitle.MouseMove
+        If m_isMouseDown AndAlso e.Button = MouseButtons.Left Then
+            Dim p As Point = CType(sender, Control).PointToScreen(e.Location)
+            parentDialog.Location = New Point(p.X - currentMouseX, p.Y - currentMouseY)
+            RaiseEvent moveControl(Me, parentDialog.Left, parentDialog.Top)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Draws a one-pixel frame round parentDialog in the header's colour.
+    ''' </summary>
+    Private Sub CustomHeader_Paint(ByVal sender As Object, ByVal e As PaintEventArgs)
+        Using pen As New Pen(Me.BackColor)
+            e.Graphics.DrawRectangle(pen, 0, 0, parentDialog.ClientSize.Width - 1, parentDialog.ClientSize.Height - 1)
+        End Using
+    End Sub
+
+#End Region
 
 End Class

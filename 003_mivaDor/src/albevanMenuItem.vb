@@ -378,4 +378,18 @@ Public Class albevanMenuItem
 
         End Set
     End Property
+
+    Private Sub lblLinkMenu_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles lblLinkMenu.LinkClicked
+        RaiseEvent onMenuClicked()
+    End Sub
+
+    ''' <summary>
+    ''' Paints the picture greyed while the item is disabled.
+    ''' </summary>
+    Private Sub drawPicturePaint(ByVal sender As Object, ByVal e As PaintEventArgs)
+        If Not Me.Enabled AndAlso Me.picShownPicture.Image IsNot Nothing Then
+            e.Graphics.Clear(Me.picShownPicture.BackColor)
+            ControlPaint.DrawImageDisabled(e.Graphics, Me.picShownPicture.Image, 0, 0, Me.picShownPicture.BackColor)
+        End If
+    End Sub
 End Class

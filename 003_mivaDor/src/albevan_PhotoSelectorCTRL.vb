@@ -106,6 +106,28 @@ Public Class albevan_PhotoSelectorCTRL
 
 #Region "Methods"
 
+    ''' <summary>
+    ''' Takes defaultWidth when it is set, and the height that keeps img's proportions in the
+    ''' picture area (Width - 2 by Height - panelCommandPanel.Height - 2).
+    ''' </summary>
+    Private Sub sizeControl(ByVal img As Image)
+        If Me.defaultWidth > 0 Then Me.Width = Me.defaultWidth
+        Me.Height = CInt((Me.Width - 2) * img.Height / img.Width) + Me.panelCommandPanel.Height + 2
+    End Sub
+
+    Private Sub lblSelectPhoto_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles lblSelectPhoto.LinkClicked
+        Using dlg As New OpenFileDialog
+            dlg.Filter = "Images|*.jpg;*.jpeg;*.png;*.gif;*.bmp"
+            If dlg.ShowDialog() = DialogResult.OK Then Me.ImageLocation = dlg.FileName
+        End Using
+    End Sub
+
+    Private Sub lblRemovePicture_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles lblRemovePicture.LinkClicked
+        Me.selectedImage = Nothing
+        Me.ImageLocation = Nothing
+        Me.picSelectedImage.Image = Nothing
+    End Sub
+
 #End Region
 
 End Class

@@ -20,4 +20,26 @@ Partial Class frmMain
     Friend WithEvents lblTitle As System.Windows.Forms.Label
     Friend WithEvents lblUS As System.Windows.Forms.Label
     Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.lblWait = New System.Windows.Forms.Label()
+        Me.SuspendLayout()
+        '
+        'lblWait
+        '
+        Me.lblWait.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.lblWait.Name = "lblWait"
+        Me.lblWait.Size = New System.Drawing.Size(400, 23)
+        Me.lblWait.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'frmMain
+        '
+        Me.ClientSize = New System.Drawing.Size(400, 200)
+        Me.Controls.Add(Me.lblWait)
+        Me.Name = "frmMain"
+        Me.Text = "albevanInitializer"
+        Me.ResumeLayout(False)
+
+    End Sub
 End Class
