@@ -216,5 +216,12 @@ Public Class albevanLabel
             Me.lblTextData.Text = value
         End Set
     End Property
+    Private Sub lblTextData_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles lblTextData.LinkClicked
+        If Me.albevan_IsLink Then RaiseEvent onDataLink_Clicked(Me)
+    End Sub
+
+    Private Sub label_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles lblTitle.DoubleClick, lblTextData.DoubleClick
+        RaiseEvent double_Click(Me)
+    End Sub
 
 End Class

@@ -96,4 +96,8 @@ Public Class albevanLabelLink
     End Property
 
 #End Region
+    Private Sub link_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles lblLinkText.LinkClicked, lblLinkDescription.LinkClicked
+        RaiseEvent linkClicked(Me, Me.linkDescription, Me.linkTitle)
+    End Sub
+
 End Class

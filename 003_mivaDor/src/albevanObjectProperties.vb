@@ -29,10 +29,10 @@ Public Class albevanObjectProperties
 
     Public Property pictureWidth() As Integer
         Get
-
+            Return Me.picShown.Width
         End Get
         Set(ByVal value As Integer)
-
+            Me.picShown.Width = value
         End Set
     End Property
 
@@ -132,6 +132,7 @@ Public Class albevanObjectProperties
             Return Me.imageFullPath_
         End Get
         Set(ByVal value As String)
+            Me.imageFullPath_ = value
 
             ' Directory.Exists returns False for Nothing, an empty string or the path of a file,
             ' and it does not throw.
@@ -141,11 +142,13 @@ Public Class albevanObjectProperties
 
                 End If
 
-            Else
-
+            ElseIf IO.File.Exists(value) Then
+                Me.picShown.Image = Image.FromFile(value)
             End If
         End Set
     End Property
-
+    Private Sub lblTile_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles lblTile.LinkClicked
+        RaiseEvent onTitleClicked()
+    End Sub
 
 End Class

@@ -24,10 +24,10 @@ Public Class albevanTemplate
 
     Public Property isUseSharedStyle_OfMainDialog() As Boolean
         Get
-
+            Return Me.isUseSharedStyleOfMainDialog
         End Get
         Set(ByVal value As Boolean)
-
+            Me.isUseSharedStyleOfMainDialog = value
         End Set
     End Property
 
@@ -37,8 +37,22 @@ Public Class albevanTemplate
             Return Me.Visible
         End Get
         Set(ByVal value As Boolean)
-
+            Me.isMainDilog = value
         End Set
     End Property
+
+    ''' <summary>
+    ''' A main dialog shares its title and icon; a dialog using the shared style takes them.
+    ''' </summary>
+    Private Sub albevanTemplate_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        If Me.isMainDilog Then
+            iTitle = Me.Text
+            iIcon = Me.Icon
+        End If
+        If Me.isUseSharedStyleOfMainDialog Then
+            Me.Text = iTitle
+            Me.Icon = iIcon
+        End If
+    End Sub
 
 End Class
