@@ -24,6 +24,10 @@ Public Class albevanAdsCTRL
 
 #Region "Global private methods of the class"
 
+    Private Sub WebBrowser1_DocumentCompleted(ByVal sender As Object, ByVal e As WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted
+        RaiseEvent DocumentCompleted(Me, New DocumentCompletedEventArgs(e.Url))
+    End Sub
+
 
 
 

@@ -42,6 +42,30 @@ Public Class albevanAutoClose
     Public Property duration As Integer
 
 #End Region
+#Region "Handlers"
 
+    Private Sub albevanAutoClose_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        If Me.isActiveAutoCloseAgent Then
+            Me.currentTimerSeconds = 0
+            Me.lblTitle.ForeColor = Me.labelForcolor
+            Me.lblTitle.Text = Me.message & " " & Me.duration
+            Me.TimerAutoClose.Start()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Counts the seconds; after duration seconds, closes form_ToClose with dialogResult.
+    ''' </summary>
+    Private Sub TimerAutoClose_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles TimerAutoClose.Tick
+        Me.currentTimerSeconds += 1
+        Me.lblTitle.Text = Me.message & " " & (Me.duration - Me.currentTimerSeconds)
+        If Me.currentTimerSeconds >= Me.duration Then
+            Me.TimerAutoClose.Stop()
+            Me.form_ToClose.DialogResult = Me.dialogResult
+            Me.form_ToClose.Close()
+        End If
+    End Sub
+
+#End Region
 
 End Class

@@ -98,5 +98,27 @@ Public Class albevanButton
     End Property
 
 #End Region
+#Region "Handlers"
+
+    Private Sub albevanButton_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        Me.picButton.Image = Me.picture
+    End Sub
+
+    Private Sub picButton_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles picButton.MouseEnter
+        Me.picButton.Image = Me.overPicture
+    End Sub
+
+    Private Sub picButton_MouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles picButton.MouseLeave
+        Me.picButton.Image = Me.picture
+    End Sub
+
+    ''' <summary>
+    ''' isControlMode is True while the Ctrl key is held.
+    ''' </summary>
+    Private Sub picButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles picButton.Click
+        RaiseEvent button_clicked(Me, (Control.ModifierKeys And Keys.Control) = Keys.Control)
+    End Sub
+
+#End Region
 
 End Class

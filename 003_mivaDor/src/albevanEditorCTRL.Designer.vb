@@ -85,4 +85,30 @@ Partial Class albevanEditorCTRL
     Friend WithEvents tsOpenSource As System.Windows.Forms.ToolStripButton
     Friend WithEvents tsZoom As System.Windows.Forms.ToolStripButton
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
+        Me.wb = New System.Windows.Forms.WebBrowser()
+        Me.SuspendLayout()
+        '
+        'ToolStrip1
+        '
+        Me.ToolStrip1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.ToolStrip1.Name = "ToolStrip1"
+        '
+        'wb
+        '
+        Me.wb.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.wb.Name = "wb"
+        '
+        'albevanEditorCTRL
+        '
+        Me.Controls.Add(Me.wb)
+        Me.Controls.Add(Me.ToolStrip1)
+        Me.Name = "albevanEditorCTRL"
+        Me.Size = New System.Drawing.Size(400, 300)
+        Me.ResumeLayout(False)
+
+    End Sub
+
 End Class

@@ -99,4 +99,25 @@ Public Class albevanFileBrowser
     End Property
 #End Region
   
+#Region "Handlers"
+
+    ''' <summary>
+    ''' Opens the files of formatList, e.g. "Text|*.TXT;*.DOC", and checks the chosen file's folder.
+    ''' </summary>
+    Private Sub btnSelectFolder_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSelectFolder.Click
+        Using dlg As New OpenFileDialog
+            dlg.Filter = Me.titleFilter & "|*." & String.Join(";*.", Me.formatList)
+            If dlg.ShowDialog() <> DialogResult.OK Then Return
+            Me.selectedFile = dlg.FileName
+        End Using
+        Me.TxtBackup.Text = Me.selectedFile
+        If albevanFolderBrowser.isAcceptedFolder(IO.Path.GetDirectoryName(Me.selectedFile), Me.file_To_check_In_selected_Folder) Then
+            RaiseEvent selectionTerminated(Me)
+        Else
+            RaiseEvent not_Accepted_Folder(Me)
+        End If
+    End Sub
+
+#End Region
+
 End Class

@@ -60,5 +60,27 @@ Public Class albevanFolderBrowser
         End Get
     End Property
 #End Region
+#Region "Handlers"
+
+    ''' <summary>
+    ''' The rule the browsers share: a folder is accepted unless fileToCheck names a file it does not hold.
+    ''' </summary>
+    Friend Shared Function isAcceptedFolder(ByVal folder As String, ByVal fileToCheck As String) As Boolean
+        Return String.IsNullOrEmpty(fileToCheck) OrElse IO.File.Exists(IO.Path.Combine(folder, fileToCheck))
+    End Function
+
+    Private Sub btnSelectFolder_button_clicked(ByVal currentClass As albevanButton, ByVal isControlMode As Boolean) Handles btnSelectFolder.button_clicked
+        Me.FolderBrowserDialog1.Description = Me.Description
+        If Me.FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then Return
+        Me.selectedFolder = Me.FolderBrowserDialog1.SelectedPath
+        Me.TextBackup.Text = Me.selectedFolder
+        If isAcceptedFolder(Me.selectedFolder, Me.file_To_check_In_selected_Folder) Then
+            RaiseEvent selectionTerminated(Me)
+        Else
+            RaiseEvent not_Accepted_Folder(Me)
+        End If
+    End Sub
+
+#End Region
 
 End Class

@@ -72,5 +72,16 @@ Public Class albevanFolderBrowser2
     End Property
 
     Property file_To_check_In_selected_Folder() As String
+    Private Sub btnSelectFolder_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSelectFolder.Click
+        Me.FolderBrowserDialog1.Description = Me.folderDialogDescription
+        If Me.FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then Return
+        Me.selectedFolder = Me.FolderBrowserDialog1.SelectedPath
+        Me.txtSelectedFolder.Text = Me.selectedFolder
+        If albevanFolderBrowser.isAcceptedFolder(Me.selectedFolder, Me.file_To_check_In_selected_Folder) Then
+            RaiseEvent onSelectionFolder(Me)
+        Else
+            RaiseEvent not_Accepted_Folder(Me)
+        End If
+    End Sub
 
 End Class

@@ -6,6 +6,10 @@ Partial Class albevanProgressWait
 
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
