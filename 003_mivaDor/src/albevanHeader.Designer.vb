@@ -54,8 +54,7 @@ Partial Class albevanHeader
         Me.lblMinimize.Dock = System.Windows.Forms.DockStyle.Right
         Me.lblMinimize.Name = "lblMinimize"
         Me.lblMinimize.Size = New System.Drawing.Size(24, 30)
-        Me.lblMinimize.Text = "_"
-        Me.lblMinimize.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblMinimize.Text = "-"
         '
         'lblMaximize2
         '
@@ -63,7 +62,6 @@ Partial Class albevanHeader
         Me.lblMaximize2.Name = "lblMaximize2"
         Me.lblMaximize2.Size = New System.Drawing.Size(24, 30)
         Me.lblMaximize2.Text = "[ ]"
-        Me.lblMaximize2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lblClose1
         '
@@ -71,7 +69,6 @@ Partial Class albevanHeader
         Me.lblClose1.Name = "lblClose1"
         Me.lblClose1.Size = New System.Drawing.Size(24, 30)
         Me.lblClose1.Text = "X"
-        Me.lblClose1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'albevanHeader
         '
