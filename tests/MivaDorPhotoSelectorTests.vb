@@ -23,10 +23,13 @@ Public Class MivaDorPhotoSelectorTests
     End Sub
 
     <Fact>
-    Public Sub ImageDataIsTheFileImageAndRemoveClearsIt()
+    Public Sub SelectLinkPicksAPhotoWhoseDataIsTheFileAndRemoveClearsIt()
         Dim p As New albevan_PhotoSelectorCTRL
+        Host(p)
         Dim path = PngFile(30, 20)
-        p.ImageLocation = path
+        AnswerNextDialog("Open", path)
+        Click(p.lblSelectPhoto)
+        Assert.Equal(path, p.ImageLocation)
         Using img = Image.FromStream(New MemoryStream(p.imageData))
             Assert.Equal(New Size(30, 20), img.Size)
         End Using
@@ -35,5 +38,6 @@ Public Class MivaDorPhotoSelectorTests
         Assert.Null(p.selectedImage)
         Assert.Null(p.picSelectedImage.Image)
         Assert.Null(p.imageData)
+        p.FindForm().Close()
     End Sub
 End Class

@@ -42,6 +42,7 @@ Public Class albevanAutoClose
     Public Property duration As Integer
 
 #End Region
+
 #Region "Handlers"
 
     Private Sub albevanAutoClose_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load

@@ -98,6 +98,7 @@ Public Class albevanButton
     End Property
 
 #End Region
+
 #Region "Handlers"
 
     Private Sub albevanButton_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load

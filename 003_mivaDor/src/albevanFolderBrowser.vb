@@ -60,6 +60,7 @@ Public Class albevanFolderBrowser
         End Get
     End Property
 #End Region
+
 #Region "Handlers"
 
     ''' <summary>

@@ -72,6 +72,7 @@ Public Class albevanFolderBrowser2
     End Property
 
     Property file_To_check_In_selected_Folder() As String
+
     Private Sub btnSelectFolder_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSelectFolder.Click
         Me.FolderBrowserDialog1.Description = Me.folderDialogDescription
         If Me.FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then Return

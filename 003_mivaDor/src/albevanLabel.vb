@@ -216,6 +216,7 @@ Public Class albevanLabel
             Me.lblTextData.Text = value
         End Set
     End Property
+
     Private Sub lblTextData_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles lblTextData.LinkClicked
         If Me.albevan_IsLink Then RaiseEvent onDataLink_Clicked(Me)
     End Sub

@@ -96,6 +96,7 @@ Public Class albevanLabelLink
     End Property
 
 #End Region
+
     Private Sub link_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles lblLinkText.LinkClicked, lblLinkDescription.LinkClicked
         RaiseEvent linkClicked(Me, Me.linkDescription, Me.linkTitle)
     End Sub

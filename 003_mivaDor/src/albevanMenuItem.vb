@@ -331,7 +331,7 @@ Public Class albevanMenuItem
     Public Property albevan_LinkMenuForeColor() As Color
 
         Get
-            Return Me.lblLinkMenu.ForeColor
+            Return Me.lblLinkMenu.LinkColor
         End Get
         Set(ByVal value As Color)
             Me.lblLinkMenu.LinkColor = value

@@ -41,6 +41,7 @@ Public Class albevanMessageCTRL
             Me.lblGoBack.Text = value
         End Set
     End Property
+
     Private Sub lblGoBack_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles lblGoBack.LinkClicked
         RaiseEvent onGoBackLinkClicked()
     End Sub

@@ -147,6 +147,7 @@ Public Class albevanObjectProperties
             End If
         End Set
     End Property
+
     Private Sub lblTile_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles lblTile.LinkClicked
         RaiseEvent onTitleClicked()
     End Sub
