@@ -24,7 +24,6 @@ Partial Class albevanAutoClose
         Me.lblTitle.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lblTitle.LinkBehavior = System.Windows.Forms.LinkBehavior.NeverUnderline
         Me.lblTitle.Name = "lblTitle"
-        Me.lblTitle.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'albevanAutoClose
         '

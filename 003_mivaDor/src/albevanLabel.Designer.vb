@@ -50,7 +50,6 @@ Partial Class albevanLabel
         Me.lblTextData.Location = New System.Drawing.Point(126, 0)
         Me.lblTextData.Name = "lblTextData"
         Me.lblTextData.Size = New System.Drawing.Size(170, 22)
-        Me.lblTextData.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'lblFooter
         '

@@ -30,7 +30,6 @@ Partial Class albevanMenuItem
         Me.lblLinkMenu.Dock = System.Windows.Forms.DockStyle.Top
         Me.lblLinkMenu.Name = "lblLinkMenu"
         Me.lblLinkMenu.Size = New System.Drawing.Size(168, 20)
-        Me.lblLinkMenu.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'lblDescription
         '

@@ -29,7 +29,6 @@ Partial Class albevanMessageCTRL
         Me.lblGoBack.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.lblGoBack.Name = "lblGoBack"
         Me.lblGoBack.Size = New System.Drawing.Size(300, 20)
-        Me.lblGoBack.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'AlbevanMenuItem1
         '

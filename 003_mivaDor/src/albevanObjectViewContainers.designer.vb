@@ -31,7 +31,6 @@ Partial Class albevanObjectViewContainers
         'lblTitle
         '
         Me.lblTitle.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.lblTitle.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'panelMain
         '

@@ -39,7 +39,6 @@ Partial Class albevan_PhotoSelectorCTRL
         Me.lblSelectPhoto.Name = "lblSelectPhoto"
         Me.lblSelectPhoto.Size = New System.Drawing.Size(100, 30)
         Me.lblSelectPhoto.Text = "Select"
-        Me.lblSelectPhoto.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lblRemovePicture
         '
@@ -47,7 +46,6 @@ Partial Class albevan_PhotoSelectorCTRL
         Me.lblRemovePicture.Name = "lblRemovePicture"
         Me.lblRemovePicture.Size = New System.Drawing.Size(100, 30)
         Me.lblRemovePicture.Text = "Remove"
-        Me.lblRemovePicture.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'albevan_PhotoSelectorCTRL
         '
