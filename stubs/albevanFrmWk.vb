@@ -1,17 +1,16 @@
 ' Stand-in for the maker's albevanFrmWk library, which can't be had here: the image helpers
 ' that albevan_PhotoSelectorCTRL calls, done with System.Drawing.
-Imports System.Drawing.Imaging
 Imports System.IO
 
 Namespace albevanFrmWk
 
     Public Class CWR
         ''' <summary>
-        ''' Encodes the image in its own format (PNG for an image made in memory).
+        ''' Encodes the image in the format it was read in.
         ''' </summary>
         Public Shared Function ImageToByteArray(ByVal img As Image) As Byte()
             Using ms As New MemoryStream
-                img.Save(ms, If(img.RawFormat.Guid = ImageFormat.MemoryBmp.Guid, ImageFormat.Png, img.RawFormat))
+                img.Save(ms, img.RawFormat)
                 Return ms.ToArray()
             End Using
         End Function
