@@ -9,6 +9,10 @@ Public Class MivaDorMenuItemTests
         AddHandler m.onMenuClicked, Sub() clicked = True
         Click(m.lblLinkMenu)
         Assert.True(clicked)
+        m.albevan_IsActiveAutoCheckingAccessRight = True
+        Assert.False(m.albevan_IsAutoAddBasicURL)
+        m.albevan_LinkMenuForeColor = Color.Green
+        Assert.Equal(Color.Green, m.albevan_LinkMenuForeColor)
     End Sub
 
     <Fact>

@@ -76,6 +76,7 @@ Public Class MivaDorViewsTests
     <Fact>
     Public Sub ContainerLaysTheViewsOutInItsFlowPanel()
         Dim c As New albevanObjectViewContainers With {.title = "Items", .isFlowLayoutMode = True}
+        Assert.True(c.isFlowLayoutMode)
         Host(c)
         Dim views As New Collection From {New albevanObjectProperties, New albevanObjectProperties}
         c.objectViewcollection = views
@@ -90,9 +91,11 @@ Public Class MivaDorViewsTests
         Dim main As New albevanTemplate With {.Text = "Main", .isMainDialog = True}
         Dim other As New albevanTemplate With {.Text = "Other", .isUseSharedStyle_OfMainDialog = True}
         Dim plain As New albevanTemplate With {.Text = "Plain"}
+        Assert.True(main.isMainDialog)
         main.Show()
         other.Show()
         plain.Show()
+        Assert.False(other.isMainDialog)
         Assert.Equal("Main", albevanTemplate.iTitle)
         Assert.Same(main.Icon, albevanTemplate.iIcon)
         Assert.Equal("Main", other.Text)

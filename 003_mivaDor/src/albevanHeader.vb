@@ -42,12 +42,13 @@ Public Class albevanHeader
         End Get
         Set(ByVal dialog As Form)
 
-            ' The field must be set first because the AddHandler lines read it back through
-            ' parentDialog. Assigning Nothing therefore throws at the first AddHandler.
+            ' The previous form's handlers are removed; Nothing detaches the header.
+            If p_ParentDialog IsNot Nothing Then
+                RemoveHandler p_ParentDialog.Paint, AddressOf Me.CustomHeader_Paint
+                RemoveHandler p_ParentDialog.MouseMove, AddressOf form_mouseMove
+            End If
             p_ParentDialog = dialog
-            ' Handlers are added on every assignment and none are removed here. Assigning the same
-            ' form twice runs each handler twice per event, and a previous form keeps its
-            ' handlers.
+            If dialog Is Nothing Then Return
             AddHandler parentDialog.Paint, AddressOf Me.CustomHeader_Paint
             AddHandler parentDialog.MouseMove, AddressOf form_mouseMove
 

@@ -40,6 +40,8 @@ Public Class albevanMenuItem
 
     Private isRightDeclared As Boolean
 
+    Private m_IsAutoAddBasicURL As Boolean
+
     Private m_DisableLinkColor As Color
     ''' <summary>
     ''' Occurs when [on menu clicked].
@@ -167,10 +169,10 @@ Public Class albevanMenuItem
 
     Public Property albevan_IsAutoAddBasicURL() As Boolean
         Get
-            Return Me.isRightDeclared
+            Return Me.m_IsAutoAddBasicURL
         End Get
         Set(ByVal value As Boolean)
-            Me.isRightDeclared = value
+            Me.m_IsAutoAddBasicURL = value
         End Set
     End Property
 
@@ -302,6 +304,7 @@ Public Class albevanMenuItem
         End Get
         Set(ByVal value As Image)
             Me.picShownPicture.Image = value
+            RemoveHandler Me.picShownPicture.Paint, AddressOf Me.drawPicturePaint
             AddHandler Me.picShownPicture.Paint, AddressOf Me.drawPicturePaint
         End Set
     End Property

@@ -134,16 +134,14 @@ Public Class albevanObjectProperties
         Set(ByVal value As String)
             Me.imageFullPath_ = value
 
-            ' Directory.Exists returns False for Nothing, an empty string or the path of a file,
+            ' File.Exists returns False for Nothing, an empty string or the path of a folder,
             ' and it does not throw.
-            If IO.Directory.Exists(value) Then
+            If IO.File.Exists(value) Then
                 If Me.isHtmlMode Then
                 Else
-
+                    Me.picShown.Image = Image.FromFile(value)
                 End If
 
-            ElseIf IO.File.Exists(value) Then
-                Me.picShown.Image = Image.FromFile(value)
             End If
         End Set
     End Property

@@ -76,6 +76,7 @@ Public Class albevanObjectViewContainers
             Return Me.isFlowLayoutMode_
         End Get
         Set(ByVal value As Boolean)
+            Me.isFlowLayoutMode_ = value
 
             If value Then
                 Me.FlowLayoutPanel1.FlowDirection = FlowLayoutPanel1.FlowDirection.LeftToRight

@@ -33,8 +33,7 @@ Public Class albevanTemplate
 
     Public Property isMainDialog() As Boolean
         Get
-            ' This reports whether the form is visible at the moment.
-            Return Me.Visible
+            Return Me.isMainDilog
         End Get
         Set(ByVal value As Boolean)
             Me.isMainDilog = value

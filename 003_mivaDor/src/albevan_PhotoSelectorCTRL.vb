@@ -30,10 +30,11 @@ Public Class albevan_PhotoSelectorCTRL
     Public ReadOnly Property imageData() As Byte()
         Get
             If Not Me.p_selectedImageLocation Is Nothing AndAlso Me.p_selectedImageLocation.Length > 0 Then
-                Dim img As Image = Image.FromFile(Me.p_selectedImageLocation)
-                If Not img Is Nothing Then
-                    Return CWR.ImageToByteArray(img)
-                End If
+                Using img As Image = Image.FromFile(Me.p_selectedImageLocation)
+                    If Not img Is Nothing Then
+                        Return CWR.ImageToByteArray(img)
+                    End If
+                End Using
 
                 Return Nothing
             Else
@@ -87,16 +88,17 @@ Public Class albevan_PhotoSelectorCTRL
             Me.p_selectedImageLocation = value
             If Not value Is Nothing AndAlso value.Length > 0 Then
 
-                Dim img As Image = Image.FromFile(value)
-                If Not img Is Nothing Then
-                    ' Must run before resizeImg, which reads Me.Width and Me.Height afterwards.
-                    Me.sizeControl(img)
-                    ' Leaves a 2-pixel margin and room for the command panel: a 200x180 control
-                    ' with a 30-pixel panel fits the picture to 198x148.
-                    Me.p_selectedImage = albevanImage.resizeImg(img, Me.Width - 2, Me.Height - Me.panelCommandPanel.Height - 2)
+                Using img As Image = Image.FromFile(value)
+                    If Not img Is Nothing Then
+                        ' Must run before resizeImg, which reads Me.Width and Me.Height afterwards.
+                        Me.sizeControl(img)
+                        ' Leaves a 2-pixel margin and room for the command panel: a 200x180 control
+                        ' with a 30-pixel panel fits the picture to 198x148.
+                        Me.p_selectedImage = albevanImage.resizeImg(img, Me.Width - 2, Me.Height - Me.panelCommandPanel.Height - 2)
 
-                    Me.picSelectedImage.Image = Me.p_selectedImage
-                End If
+                        Me.picSelectedImage.Image = Me.p_selectedImage
+                    End If
+                End Using
 
             End If
         End Set
