@@ -2,7 +2,7 @@ Partial Class albevanFolderBrowser
     Inherits System.Windows.Forms.UserControl
 
     'Required by the Windows Designer
-    Private IC_Blueprint As System.ComponentModel.IContainer
+    Private components As System.ComponentModel.IContainer
 
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
     Friend WithEvents panelMain As System.Windows.Forms.Panel

@@ -4,7 +4,7 @@ Partial Class albevanFolderBrowser2
 
     'Required by the Windows Designer
     'Requise par le Concepteur de Windows Forms
-    Private IC_Blueprint As System.ComponentModel.IContainer
+    Private components As System.ComponentModel.IContainer
 
     Friend WithEvents btnSelectFolder As System.Windows.Forms.Button
     Friend WithEvents txtSelectedFolder As System.Windows.Forms.TextBox

@@ -3,7 +3,7 @@ Partial Class albevanHeader
 
     'Required by the Windows Designer
     'Requise par le Concepteur de Windows Forms
-    Private IC_Blueprint As System.ComponentModel.IContainer
+    Private components As System.ComponentModel.IContainer
 
     Friend WithEvents panelMain As System.Windows.Forms.Panel
     Friend WithEvents lblClose1 As System.Windows.Forms.LinkLabel
