@@ -60,7 +60,7 @@ Public Class MivaDorViewsTests
         Assert.Equal(40, o.picShown.Width)
         Dim clicked = False
         AddHandler o.onTitleClicked, Sub() clicked = True
-        Click(o.lblTile)
+        Click(o.lblTitle)
         Assert.True(clicked)
         o.imageFilePath = IO.Path.GetTempPath()
         Assert.Null(o.image)

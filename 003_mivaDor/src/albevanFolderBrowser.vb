@@ -2,7 +2,7 @@ Public Class albevanFolderBrowser
 #Region "DECLARATION"
     Private Shared albevanFolderBrowser_IC_AllobjectList As New System.Collections.Generic.List(Of WeakReference) ' liste de type weakreference definie dans l'espace de nom systeme.collection.generic
     Const This_ClassName As String = "AlbevanFolderBrowser"
-    Dim currentSeletedPath As String
+    Dim currentSelectedPath As String
     Dim m_isRightToLeft As Boolean
 #End Region
 
@@ -18,11 +18,11 @@ Public Class albevanFolderBrowser
     ''' <returns>string</returns>
     Property selectedFolder() As String
         Get
-            Return currentSeletedPath
+            Return currentSelectedPath
         End Get
         Set(ByVal value As String)
             ' Only stores the path. No event is raised and no child control is updated.
-            currentSeletedPath = value
+            currentSelectedPath = value
         End Set
     End Property
 

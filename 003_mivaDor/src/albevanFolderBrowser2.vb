@@ -5,7 +5,7 @@
 Public Class albevanFolderBrowser2
     Shared albevanFolderBrowser_IC_AllobjectList As New System.Collections.Generic.List(Of WeakReference) ' liste de type weakreference definie dans l'espace de nom systeme.collection.generic
     Const This_ClassName As String = "albevanFoderBrowser"
-    Dim currentSeletedPath As String
+    Dim currentSelectedPath As String
 
     Public Event onSelectionFolder(ByVal sender As Object)
     Public Event not_Accepted_Folder(ByVal sender As Object)
@@ -63,11 +63,11 @@ Public Class albevanFolderBrowser2
     ''' <returns>string</returns>
     Property selectedFolder() As String
         Get
-            Return currentSeletedPath
+            Return currentSelectedPath
         End Get
         Set(ByVal value As String)
             ' Stores the path only. txtSelectedFolder.Text is not updated by this setter.
-            currentSeletedPath = value
+            currentSelectedPath = value
         End Set
     End Property
 

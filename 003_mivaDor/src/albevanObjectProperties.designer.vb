@@ -5,22 +5,22 @@ Partial Class albevanObjectProperties
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents lblTile As System.Windows.Forms.LinkLabel
+    Friend WithEvents lblTitle As System.Windows.Forms.LinkLabel
     Friend WithEvents picShown As System.Windows.Forms.PictureBox
     Friend WithEvents lblMessage As System.Windows.Forms.Label
     Friend WithEvents WebBrowser As System.Windows.Forms.WebBrowser
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.lblTile = New System.Windows.Forms.LinkLabel()
+        Me.lblTitle = New System.Windows.Forms.LinkLabel()
         Me.picShown = New System.Windows.Forms.PictureBox()
         Me.lblMessage = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
-        'lblTile
+        'lblTitle
         '
-        Me.lblTile.Dock = System.Windows.Forms.DockStyle.Top
-        Me.lblTile.Size = New System.Drawing.Size(150, 20)
+        Me.lblTitle.Dock = System.Windows.Forms.DockStyle.Top
+        Me.lblTitle.Size = New System.Drawing.Size(150, 20)
         '
         'picShown
         '
@@ -36,7 +36,7 @@ Partial Class albevanObjectProperties
         '
         Me.Controls.Add(Me.lblMessage)
         Me.Controls.Add(Me.picShown)
-        Me.Controls.Add(Me.lblTile)
+        Me.Controls.Add(Me.lblTitle)
         Me.Size = New System.Drawing.Size(150, 100)
         Me.ResumeLayout(False)
 

@@ -60,19 +60,19 @@ Public Class albevanObjectProperties
     ''' </summary>
     Public Property titleBackColor() As Color
         Get
-            Return Me.lblTile.BackColor
+            Return Me.lblTitle.BackColor
         End Get
         Set(ByVal value As Color)
-            Me.lblTile.BackColor = value
+            Me.lblTitle.BackColor = value
         End Set
     End Property
 
     Public Property titleForeColor() As Color
         Get
-            Return Me.lblTile.ForeColor
+            Return Me.lblTitle.ForeColor
         End Get
         Set(ByVal value As Color)
-            Me.lblTile.ForeColor = value
+            Me.lblTitle.ForeColor = value
         End Set
     End Property
     ''' <summary>
@@ -92,10 +92,10 @@ Public Class albevanObjectProperties
     ''' </summary>
     Public Property title() As String
         Get
-            Return Me.lblTile.Text
+            Return Me.lblTitle.Text
         End Get
         Set(ByVal value As String)
-            Me.lblTile.Text = value
+            Me.lblTitle.Text = value
         End Set
     End Property
 
@@ -146,7 +146,7 @@ Public Class albevanObjectProperties
         End Set
     End Property
 
-    Private Sub lblTile_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles lblTile.LinkClicked
+    Private Sub lblTile_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles lblTitle.LinkClicked
         RaiseEvent onTitleClicked()
     End Sub
 
