@@ -57,9 +57,7 @@ Public Class albevanFTPUploader
     ''' </summary>
     Public ReadOnly Property inactivityDelay As Long
         Get
-            Dim spent As TimeSpan
-            spent = DateTime.Now - Me.lastSendTime
-            Return spent.TotalSeconds
+            Return (DateTime.Now - Me.lastSendTime).TotalSeconds
         End Get
     End Property
 

@@ -13,11 +13,9 @@ Public Class albevanLabelLink
             Return Me.lblLinkDescription.Font
         End Get
         Set(ByVal value As Font)
-            Dim fnt As Font
             ' Keeps only name and size. Bold, italic and the unit of value are dropped, and
             ' Nothing throws here.
-            fnt = New Font(value.Name, value.Size)
-            Me.lblLinkDescription.Font = fnt
+            Me.lblLinkDescription.Font = New Font(value.Name, value.Size)
         End Set
     End Property
 

@@ -79,7 +79,7 @@ Public Class albevanObjectViewContainers
             Me.isFlowLayoutMode_ = value
 
             If value Then
-                Me.FlowLayoutPanel1.FlowDirection = FlowLayoutPanel1.FlowDirection.LeftToRight
+                Me.FlowLayoutPanel1.FlowDirection = FlowDirection.LeftToRight
                 Me.FlowLayoutPanel1.WrapContents = True
                 Me.FlowLayoutPanel1.AutoScroll = True
                 Me.FlowLayoutPanel1.Top = 0
