@@ -13,8 +13,6 @@ Module AppGlobals
     ''' </summary>
     Public isLightVersion As Boolean = True
 
-    '/?/ dec:global:item {
-
     Public Enum SENDING_STATUS As Integer
         ''' <summary>
         ''' Values are explicit and skip 2; renumbering changes every integer they convert to.
@@ -23,7 +21,5 @@ Module AppGlobals
         FAILED = 0
         NONE = 3
     End Enum
-
-    '/?/}
 
 End Module
